@@ -44,7 +44,6 @@ Public Class Empresas
     <Fact>
     Public Sub EmpleadoNoEncontrado()
         Empresa("Acme")
-        Empresa("Otra")
         For Each intento In {({"Acme", "Ana", "2"}), ({"Nadie", "Ana", "1"})}
             Dim sesion As New Inicio_Sesión With {.EMP = intento(0)}
             sesion.Show()
