@@ -11,9 +11,15 @@ Public Class Agregar
         cmdAgregar.Parameters.AddWithValue("@Domicilio", Edomicilio.Text)
         cmdAgregar.Parameters.AddWithValue("@Telefono", Etelefono.Text)
         cmdAgregar.Parameters.AddWithValue("@Empresa", Empresa)
-        cn.Open()
-        cmdAgregar.ExecuteReader.Close()
-        cn.Close()
+        Try
+            cn.Open()
+            cmdAgregar.ExecuteReader.Close()
+        Catch ex As Common.DbException
+            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
+            Return
+        Finally
+            cn.Close()
+        End Try
         MsgBox("Cliente Agregado.")
         Me.Close()
     End Sub

@@ -8,11 +8,17 @@ Public Class Agregar_Empleados
         Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")  '//conectar con base
         Dim cmdAgregar As New OleDbCommand("INSERT INTO [Empleados](Nombre, Pass, Empresa)VALUES(?,?,?)", cn)
         cmdAgregar.Parameters.AddWithValue("@Nombre", Enombre.Text)
-        cmdAgregar.Parameters.AddWithValue("@Pass", Epass.Text)
+        cmdAgregar.Parameters.AddWithValue("@Pass", Cifrar(Epass.Text))
         cmdAgregar.Parameters.AddWithValue("@Empresa", emp)
-        cn.Open()
-        cmdAgregar.ExecuteReader.Close()
-        cn.Close()
+        Try
+            cn.Open()
+            cmdAgregar.ExecuteReader.Close()
+        Catch ex As Common.DbException
+            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
+            Return
+        Finally
+            cn.Close()
+        End Try
         MsgBox("Empleado Agregado.")
         Me.Close()
     End Sub

@@ -13,9 +13,15 @@ Public Class Agregar_Ventas
         cmdAgregar.Parameters.AddWithValue("@Producto", Eproducto.Text)
         cmdAgregar.Parameters.AddWithValue("@Precio", Eprecio.Text)
         cmdAgregar.Parameters.AddWithValue("@Empresa", Empresa)
-        cn.Open()
-        cmdAgregar.ExecuteReader.Close()
-        cn.Close()
+        Try
+            cn.Open()
+            cmdAgregar.ExecuteReader.Close()
+        Catch ex As Common.DbException
+            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
+            Return
+        Finally
+            cn.Close()
+        End Try
         MsgBox("Venta Agregada.")
         Me.Close()
     End Sub

@@ -9,14 +9,13 @@ Public Class Form1
         Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")  '//conectar con base
         Dim U As String = Eusuario.Text                                 '/Viariable U renombra lo que pondrá el cliente en eusuario.Text
         Dim C As String = Eclave.Text                                   '/Viariable C renombra lo que pondrá el cliente en Eclave.Text
-        Dim query As String = "SELECT * FROM [Empresas] WHERE Nombre_Emp=? AND Clave=?"  '/query revisa que ambos datos coincidan en la base.
+        Dim query As String = "SELECT * FROM [Empresas] WHERE Nombre_Emp=?"  '/query busca la empresa; su clave, guardada como hash, se compara abajo.
         Dim Da As New OleDbDataAdapter(query, cn)         '/Variable Da lee el contenido de cn y el del query.  
         Da.SelectCommand.Parameters.AddWithValue("@Nombre_Emp", U)
-        Da.SelectCommand.Parameters.AddWithValue("@Clave", C)
         Dim Ds As New DataSet
         Ds.Tables.Add("[Nombre_Emp]")        '/Reseptor de la BD.
         Da.Fill(Ds.Tables("[Nombre_Emp]"))
-        If (Ds.Tables("[Nombre_Emp]").Rows.Count = 0) Then   '//Si lo que el cliente coloca en nombre de la empresa y clave no coincide, MsgBox saldrá; si coincide abre Inicio_Sesión.
+        If Not Ds.Tables("[Nombre_Emp]").Rows.Cast(Of DataRow)().Any(Function(fila) Coincide(C, fila("Clave"))) Then   '//Si lo que el cliente coloca en nombre de la empresa y clave no coincide, MsgBox saldrá; si coincide abre Inicio_Sesión.
             MsgBox("Datos Incorrectos.")
         Else                                                             '//y abre el formulario siguiente.
             Dim p As New Perfil
@@ -39,18 +38,24 @@ Public Class Form1
         CadenaInsertar = "INSERT INTO [Empresas](Nombre_Emp, Clave, Domicilio, Telefono, Descripcion)VALUES(?,?,?,?,?)" '//Insertar en la base
         Dim cmdAgregar As New OleDbCommand(CadenaInsertar, cnb)
         cmdAgregar.Parameters.AddWithValue("@Nombre_Emp", EREmp)
-        cmdAgregar.Parameters.AddWithValue("@Clave", Clave)
+        cmdAgregar.Parameters.AddWithValue("@Clave", Cifrar(Clave))
         cmdAgregar.Parameters.AddWithValue("@Domicilio", Domicilio)
         cmdAgregar.Parameters.AddWithValue("@Telefono", Telefono)
         cmdAgregar.Parameters.AddWithValue("@Descripcion", ERDes)
         Dim drRegistar As OleDbDataReader
-        cnb.Open()
-        drRegistar = cmdAgregar.ExecuteReader
-        drRegistar.Close()
-        cnb.Close()
+        Try
+            cnb.Open()
+            drRegistar = cmdAgregar.ExecuteReader
+            drRegistar.Close()
+        Catch ex As Common.DbException
+            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
+            Return
+        Finally
+            cnb.Close()
+        End Try
         MsgBox(" Datos Almacenados Correctamente, Bienvenido")
         Dim pp As New PrimerosPasos
-        Perfil.Snombre.Text = "Bienvenidos" + Eusuario.Text  '//Perfil toma nombre de eusuario.Text 
+        Perfil.Snombre.Text = "Bienvenidos" + EREmp  '//Perfil toma nombre de la empresa registrada 
 
         pp.Enombre.Text = EREmp '// cuadrito de texto del form siguiente, toma valor de ingreso de registro.
         pp.Show()

@@ -18,19 +18,18 @@ Public Class Inicio_Sesión
 
         Usuario = Eempleado.Text
         Pass = Epass.Text
-        ' OLE DB ignores parameter names and binds by position, so the three AddWithValue calls
-        ' must stay in the order of the ? marks.
-        Cadena = "SELECT * FROM [Empleados] WHERE Nombre=? AND Pass=? AND Empresa=?"
+        ' OLE DB ignores parameter names and binds by position, so the two AddWithValue calls
+        ' must stay in the order of the ? marks. The password is kept hashed and compared below.
+        Cadena = "SELECT * FROM [Empleados] WHERE Nombre=? AND Empresa=?"
         adaptador = New OleDbDataAdapter(Cadena, Conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("@Nombre", Usuario)
-        adaptador.SelectCommand.Parameters.AddWithValue("@Pass", Pass)
         ' A null EMP is sent as an empty string.
         adaptador.SelectCommand.Parameters.AddWithValue("@Empresa", If(EMP, ""))
         Datos = New DataSet
         ' The bracketed name is only a key into the DataSet and must match the two lookups below.
         Datos.Tables.Add("[Empresa]")
         adaptador.Fill(Datos.Tables.Item("[Empresa]"))
-        If Datos.Tables.Item("[Empresa]").Rows.Count = 0 Then
+        If Not Datos.Tables.Item("[Empresa]").Rows.Cast(Of DataRow)().Any(Function(fila) Coincide(Pass, fila("Pass"))) Then
             MsgBox("No Se Encontro El Empleado.")
         Else
             Dim P As New Perfil

@@ -27,6 +27,8 @@ Public Class Perfil
         Visor.Visible = True
         Bbuscar.Visible = True
         Bagregar.Visible = True
+        Etiquetaaux.Visible = False
+        Vertotal.Visible = False
         Dim conexion As OleDbConnection
         ' |DataDirectory| is resolved at run time to the application's data folder, where BD2.mdb
         ' must exist.
@@ -94,6 +96,8 @@ Public Class Perfil
         Visor.Visible = True
         Bbuscar.Visible = True
         Bagregar.Visible = True
+        Etiquetaaux.Visible = False
+        Vertotal.Visible = False
         Dim conexion As OleDbConnection
         conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
         Dim empresas As String
@@ -144,6 +148,8 @@ Public Class Perfil
         Visor.Visible = True
         Bbuscar.Visible = True
         Bagregar.Visible = True
+        Etiquetaaux.Visible = False
+        Vertotal.Visible = False
         Dim conexion As OleDbConnection
         conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
         Dim empresas As String

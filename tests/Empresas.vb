@@ -5,17 +5,17 @@ Public Class Empresas
 
     <Fact>
     Public Sub RegistroPrimerosPasosEIngresos()
-        Dim pasos As PrimerosPasos = Registrar("Acme", "k1")
+        Dim pasos As PrimerosPasos = Registrar("Acme", "ClaveAcme1")
         Assert.Equal("Acme", pasos.Enombre.Text)
         pasos.Eempleado.Text = "Ana"
-        pasos.Epass.Text = "p1"
+        pasos.Epass.Text = "PassAna1"
         Pulsar(pasos.Bregistrar)
         Assert.False(pasos.Visible)
         Dim sesion As Inicio_Sesión = Ultima(Of Inicio_Sesión)()
         Assert.Equal("Acme", sesion.EMP)
 
         sesion.Eempleado.Text = "Ana"
-        sesion.Epass.Text = "p1"
+        sesion.Epass.Text = "PassAna1"
         Pulsar(sesion.Button1)
         Dim perfil As Perfil = Ultima(Of Perfil)()
         Assert.Equal({"Bienvenido:  Ana", "Acme", "Ana", "Acme"}, {perfil.VerEmpleado.Text, perfil.Snombre.Text, perfil.Empleado, perfil.Empresa})
@@ -23,11 +23,16 @@ Public Class Empresas
         Dim inicio As New Form1
         inicio.Show()
         inicio.Eusuario.Text = "Acme"
-        inicio.Eclave.Text = "k1"
+        inicio.Eclave.Text = "ClaveAcme1"
         Pulsar(inicio.Bingresar)
         Assert.False(inicio.Visible)
         Assert.NotSame(sesion, Ultima(Of Inicio_Sesión)())
         Assert.Equal("Acme", Ultima(Of Inicio_Sesión)().EMP)
+
+        ' The key and the password are kept hashed, never as typed.
+        Dim datos As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.GetData("DataDirectory"), "BD2.mdb"))
+        Assert.DoesNotContain("ClaveAcme1", datos)
+        Assert.DoesNotContain("PassAna1", datos)
     End Sub
 
     <Fact>
