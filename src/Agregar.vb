@@ -11,15 +11,7 @@ Public Class Agregar
         cmdAgregar.Parameters.AddWithValue("@Domicilio", Edomicilio.Text)
         cmdAgregar.Parameters.AddWithValue("@Telefono", Etelefono.Text)
         cmdAgregar.Parameters.AddWithValue("@Empresa", Empresa)
-        Try
-            cn.Open()
-            cmdAgregar.ExecuteReader.Close()
-        Catch ex As Common.DbException
-            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
-            Return
-        Finally
-            cn.Close()
-        End Try
+        If Not Almacenar(cmdAgregar) Then Return
         MsgBox("Cliente Agregado.")
         Me.Close()
     End Sub

@@ -10,15 +10,7 @@ Public Class Agregar_Empleados
         cmdAgregar.Parameters.AddWithValue("@Nombre", Enombre.Text)
         cmdAgregar.Parameters.AddWithValue("@Pass", Cifrar(Epass.Text))
         cmdAgregar.Parameters.AddWithValue("@Empresa", emp)
-        Try
-            cn.Open()
-            cmdAgregar.ExecuteReader.Close()
-        Catch ex As Common.DbException
-            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
-            Return
-        Finally
-            cn.Close()
-        End Try
+        If Not Almacenar(cmdAgregar) Then Return
         MsgBox("Empleado Agregado.")
         Me.Close()
     End Sub

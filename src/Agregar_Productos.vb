@@ -11,15 +11,7 @@ Public Class Agregar_Productos
         cmdAgregar.Parameters.AddWithValue("@Producto", Eproducto.Text)
         cmdAgregar.Parameters.AddWithValue("@Precio", Eprecio.Text)
         cmdAgregar.Parameters.AddWithValue("@Empresa", emp)
-        Try
-            cn.Open()
-            cmdAgregar.ExecuteReader.Close()
-        Catch ex As Common.DbException
-            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
-            Return
-        Finally
-            cn.Close()
-        End Try
+        If Not Almacenar(cmdAgregar) Then Return
         MsgBox("Producto Agregado.")
         Me.Close()
     End Sub

@@ -13,15 +13,7 @@ Public Class Agregar_Ventas
         cmdAgregar.Parameters.AddWithValue("@Producto", Eproducto.Text)
         cmdAgregar.Parameters.AddWithValue("@Precio", Eprecio.Text)
         cmdAgregar.Parameters.AddWithValue("@Empresa", Empresa)
-        Try
-            cn.Open()
-            cmdAgregar.ExecuteReader.Close()
-        Catch ex As Common.DbException
-            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
-            Return
-        Finally
-            cn.Close()
-        End Try
+        If Not Almacenar(cmdAgregar) Then Return
         MsgBox("Venta Agregada.")
         Me.Close()
     End Sub

@@ -42,17 +42,7 @@ Public Class Form1
         cmdAgregar.Parameters.AddWithValue("@Domicilio", Domicilio)
         cmdAgregar.Parameters.AddWithValue("@Telefono", Telefono)
         cmdAgregar.Parameters.AddWithValue("@Descripcion", ERDes)
-        Dim drRegistar As OleDbDataReader
-        Try
-            cnb.Open()
-            drRegistar = cmdAgregar.ExecuteReader
-            drRegistar.Close()
-        Catch ex As Common.DbException
-            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
-            Return
-        Finally
-            cnb.Close()
-        End Try
+        If Not Almacenar(cmdAgregar) Then Return
         MsgBox(" Datos Almacenados Correctamente, Bienvenido")
         Dim pp As New PrimerosPasos
         Perfil.Snombre.Text = "Bienvenidos" + EREmp  '//Perfil toma nombre de la empresa registrada 

@@ -8,15 +8,7 @@ Public Class PrimerosPasos
         cmdAgregar.Parameters.AddWithValue("@Nombre", Eempleado.Text)
         cmdAgregar.Parameters.AddWithValue("@Pass", Cifrar(Epass.Text))
         cmdAgregar.Parameters.AddWithValue("@Empresa", Enombre.Text)
-        Try
-            cn.Open()
-            cmdAgregar.ExecuteReader.Close()
-        Catch ex As Common.DbException
-            MsgBox("No Se Pudieron Almacenar Los Datos. " & ex.Message)
-            Return
-        Finally
-            cn.Close()
-        End Try
+        If Not Almacenar(cmdAgregar) Then Return
         MsgBox("Empleado Registrado.")
         Dim INC As New Inicio_Sesión
         INC.EMP = Enombre.Text
