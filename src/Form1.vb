@@ -18,7 +18,6 @@ Public Class Form1
         If Not Ds.Tables("[Nombre_Emp]").Rows.Cast(Of DataRow)().Any(Function(fila) Coincide(C, fila("Clave"))) Then   '//Si lo que el cliente coloca en nombre de la empresa y clave no coincide, MsgBox saldrá; si coincide abre Inicio_Sesión.
             MsgBox("Datos Incorrectos.")
         Else                                                             '//y abre el formulario siguiente.
-            Dim p As New Perfil
             Dim INC As New Inicio_Sesión
             INC.EMP = U
             INC.Show()

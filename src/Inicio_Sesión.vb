@@ -1,4 +1,3 @@
-Imports Aplicación_Final.Perfil
 Imports System.Data.OleDb
 
 Public Class Inicio_Sesión

@@ -9,7 +9,6 @@ Public Class Perfil
     Public Empleado As String
     Dim Control As Integer
     Dim busqueda As String
-    Dim aux As Integer
     Private Sub Perfil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
