@@ -32,9 +32,9 @@ Public Class Perfil
         ' |DataDirectory| is resolved at run time to the application's data folder, where BD2.mdb
         ' must exist.
         conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-        Dim empresas As String
-        empresas = "SELECT Id, Nombre, Domicilio, Telefono FROM [Clientes] WHERE Empresa=?"
-        Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+        Dim consulta As String
+        consulta = "SELECT Id, Nombre, Domicilio, Telefono FROM [Clientes] WHERE Empresa=?"
+        Dim adaptador As New OleDbDataAdapter(consulta, conexion)
         ' A Nothing Empresa is sent as an empty string, so the query matches rows with an empty
         ' Empresa instead of failing on a null parameter.
         adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
@@ -54,9 +54,9 @@ Public Class Perfil
         Bagregar.Visible = True
         Dim conexion As OleDbConnection
         conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-        Dim empresas As String
-        empresas = "SELECT Id, Cliente, Empleado, Producto, Precio FROM [Ventas] WHERE Empresa=?"
-        Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+        Dim consulta As String
+        consulta = "SELECT Id, Cliente, Empleado, Producto, Precio FROM [Ventas] WHERE Empresa=?"
+        Dim adaptador As New OleDbDataAdapter(consulta, conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
         Dim DS As New DataSet()
         DS.Tables.Add("[Empresa]")
@@ -69,10 +69,10 @@ Public Class Perfil
         Visor.DataSource = DS.Tables("[Empresa]")
 
         If (DS.Tables("[Empresa]").Rows.Count > 0) Then
-            Dim cs As String
-            cs = "SELECT SUM(Precio) FROM [Ventas] WHERE Empresa=?"
-            Dim vendedores As New OleDbCommand(cs, conexion)
-            vendedores.Parameters.AddWithValue("?", If(Empresa, ""))
+            Dim consultaTotal As String
+            consultaTotal = "SELECT SUM(Precio) FROM [Ventas] WHERE Empresa=?"
+            Dim comandoTotal As New OleDbCommand(consultaTotal, conexion)
+            comandoTotal.Parameters.AddWithValue("?", If(Empresa, ""))
             Etiquetaaux.Visible = True
             Etiquetaaux.Text = "TOTAL:"
             Vertotal.Visible = True
@@ -82,7 +82,7 @@ Public Class Perfil
             ' The query only runs when at least one sale was listed. The Object result is
             ' converted to Integer, which drops fractions by rounding half to even: 12.5 shows as
             ' 12 and 13.5 as 14.
-            Dim Total As Integer = vendedores.ExecuteScalar()
+            Dim Total As Integer = comandoTotal.ExecuteScalar()
             conexion.Close()
             Vertotal.Text = Total
 
@@ -99,9 +99,9 @@ Public Class Perfil
         Vertotal.Visible = False
         Dim conexion As OleDbConnection
         conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-        Dim empresas As String
-        empresas = "SELECT Id_Empleado, Nombre FROM [Empleados] WHERE Empresa=?"
-        Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+        Dim consulta As String
+        consulta = "SELECT Id_Empleado, Nombre FROM [Empleados] WHERE Empresa=?"
+        Dim adaptador As New OleDbDataAdapter(consulta, conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
         Dim DS As New DataSet()
         DS.Tables.Add("[Empresa]")
@@ -151,9 +151,9 @@ Public Class Perfil
         Vertotal.Visible = False
         Dim conexion As OleDbConnection
         conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-        Dim empresas As String
-        empresas = "SELECT Id, Producto, Precio FROM [Productos] WHERE Empresa=?"
-        Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+        Dim consulta As String
+        consulta = "SELECT Id, Producto, Precio FROM [Productos] WHERE Empresa=?"
+        Dim adaptador As New OleDbDataAdapter(consulta, conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
         Dim DS As New DataSet()
         DS.Tables.Add("[Empresa]")
@@ -207,20 +207,20 @@ Public Class Perfil
 
             Dim conexion As OleDbConnection
             conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-            Dim empresas As String
-            empresas = "SELECT Id, Cliente, Empleado, Producto, Precio FROM [Ventas] WHERE Empresa=? AND Cliente=?"
-            Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+            Dim consulta As String
+            consulta = "SELECT Id, Cliente, Empleado, Producto, Precio FROM [Ventas] WHERE Empresa=? AND Cliente=?"
+            Dim adaptador As New OleDbDataAdapter(consulta, conexion)
             ' OLE DB binds "?" placeholders by position and ignores their names. Empresa must be
             ' added before busqueda to match the WHERE order.
             adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
             adaptador.SelectCommand.Parameters.AddWithValue("?", busqueda)
-            Dim cs As String
-            cs = "SELECT SUM(Precio) FROM [Ventas] WHERE Empresa=? AND Cliente=?"
-            Dim vendedores As New OleDbCommand(cs, conexion)
+            Dim consultaTotal As String
+            consultaTotal = "SELECT SUM(Precio) FROM [Ventas] WHERE Empresa=? AND Cliente=?"
+            Dim comandoTotal As New OleDbCommand(consultaTotal, conexion)
             ' This command has its own parameter list, so both values are added again in the same
             ' order.
-            vendedores.Parameters.AddWithValue("?", If(Empresa, ""))
-            vendedores.Parameters.AddWithValue("?", busqueda)
+            comandoTotal.Parameters.AddWithValue("?", If(Empresa, ""))
+            comandoTotal.Parameters.AddWithValue("?", busqueda)
             Dim DS As New DataSet()
             DS.Tables.Add("[Empresa]")
             adaptador.Fill(DS.Tables("[Empresa]"))
@@ -229,7 +229,7 @@ Public Class Perfil
             Etiquetaaux.Text = "TOTAL:"
             Vertotal.Visible = True
             conexion.Open()
-            Dim resultado As Object = vendedores.ExecuteScalar()
+            Dim resultado As Object = comandoTotal.ExecuteScalar()
             ' SUM returns NULL when no sale matches the client, so DBNull is shown as 0 and a
             ' client with no sales reads "TOTAL: 0".
             Dim Total As Integer = If(IsDBNull(resultado), 0, CInt(resultado))
@@ -244,9 +244,9 @@ Public Class Perfil
 
             Dim conexion As OleDbConnection
             conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-            Dim empresas As String
-            empresas = "SELECT Id, Nombre, Domicilio, Telefono FROM [Clientes] WHERE Empresa=? AND Nombre=?"
-            Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+            Dim consulta As String
+            consulta = "SELECT Id, Nombre, Domicilio, Telefono FROM [Clientes] WHERE Empresa=? AND Nombre=?"
+            Dim adaptador As New OleDbDataAdapter(consulta, conexion)
             adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
             adaptador.SelectCommand.Parameters.AddWithValue("?", busqueda)
             Dim DS As New DataSet()
@@ -261,9 +261,9 @@ Public Class Perfil
 
             Dim conexion As OleDbConnection
             conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-            Dim empresas As String
-            empresas = "SELECT Id, Producto, Precio FROM [Productos] WHERE Empresa=? AND Producto=?"
-            Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+            Dim consulta As String
+            consulta = "SELECT Id, Producto, Precio FROM [Productos] WHERE Empresa=? AND Producto=?"
+            Dim adaptador As New OleDbDataAdapter(consulta, conexion)
             adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
             adaptador.SelectCommand.Parameters.AddWithValue("?", busqueda)
             Dim DS As New DataSet()
@@ -277,9 +277,9 @@ Public Class Perfil
 
             Dim conexion As OleDbConnection
             conexion = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\BD2.mdb")
-            Dim empresas As String
-            empresas = "SELECT Id_Empleado, Nombre FROM [Empleados] WHERE Empresa=? AND Id_Empleado=?"
-            Dim adaptador As New OleDbDataAdapter(empresas, conexion)
+            Dim consulta As String
+            consulta = "SELECT Id_Empleado, Nombre FROM [Empleados] WHERE Empresa=? AND Id_Empleado=?"
+            Dim adaptador As New OleDbDataAdapter(consulta, conexion)
             adaptador.SelectCommand.Parameters.AddWithValue("?", If(Empresa, ""))
             adaptador.SelectCommand.Parameters.AddWithValue("?", busqueda)
             Dim DS As New DataSet()
