@@ -13,12 +13,12 @@ Public Class Modificar_Venta
     ''' These strings are built when the form is constructed, so they keep the value venta had then;
     ''' assigning venta later leaves them unchanged.
     ''' </summary>
-    Dim consulta As String = "SELECT Cliente FROM [Ventas] WHERE Id='" & venta & "'"
-    Dim consultab As String = "SELECT Producto FROM [Ventas] WHERE Id='" & venta & "'"
-    Dim consultac As String = "SELECT Precio FROM [Ventas] WHERE Id='" & venta & "'"
-    Dim adaptador As New OleDbDataAdapter(consulta, conex)
-    Dim adaptadorb As New OleDbDataAdapter(consultab, conex)
-    Dim adaptadorc As New OleDbDataAdapter(consultac, conex)
+    Dim consultaCliente As String = "SELECT Cliente FROM [Ventas] WHERE Id='" & venta & "'"
+    Dim consultaProducto As String = "SELECT Producto FROM [Ventas] WHERE Id='" & venta & "'"
+    Dim consultaPrecio As String = "SELECT Precio FROM [Ventas] WHERE Id='" & venta & "'"
+    Dim adaptadorCliente As New OleDbDataAdapter(consultaCliente, conex)
+    Dim adaptadorProducto As New OleDbDataAdapter(consultaProducto, conex)
+    Dim adaptadorPrecio As New OleDbDataAdapter(consultaPrecio, conex)
     Dim Dset As New DataSet
 
 
